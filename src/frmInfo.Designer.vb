@@ -167,7 +167,7 @@ Partial Class frmInfo
         '
         'picMELSATIXTitanus
         '
-        Me.picMELSATIXTitanus.Image = My.Resources.Resources.MELSATIXTitanus2
+        Me.picMELSATIXTitanus.Image = My.Resources.Resources.WAGTitanus2
         Me.picMELSATIXTitanus.Location = New System.Drawing.Point(13, 664)
         Me.picMELSATIXTitanus.Name = "picMELSATIXTitanus"
         Me.picMELSATIXTitanus.Size = New System.Drawing.Size(509, 325)

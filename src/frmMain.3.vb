@@ -225,7 +225,7 @@ Partial Public Class frmMain
 
                 gstrCompany = "OEM"
                 picLogo.Image = picBOSLogo.Image
-                frmInfo.picTelrilor.Image = frmInfo.picBOSTelrilor.Image
+                frmInfo.picTitanus.Image = frmInfo.picBOSTitanus.Image
                 With cboDeviceType
                     .Items.Add(GetName_Device(4))
                     .Items.Add(GetName_Device(5))
@@ -235,7 +235,7 @@ Partial Public Class frmMain
 
                 gstrCompany = "OEM"
                 picLogo.Image = picESSLogo.Image
-                frmInfo.picTelrilor.Image = frmInfo.picESSTelrilor.Image
+                frmInfo.picTitanus.Image = frmInfo.picESSTitanus.Image
                 With cboDeviceType
                     .Items.Add(GetName_Device(6))
                 End With
@@ -245,7 +245,7 @@ Partial Public Class frmMain
                 gstrCompany = "ZENLALIO Group GmbH"
                 gstrCompanyHon = "Honeywell"
                 picLogo.Image = picHONLogo.Image
-                frmInfo.picTelrilor.Image = frmInfo.picHonInfo.Image
+                frmInfo.picTitanus.Image = frmInfo.picHonInfo.Image
                 With cboDeviceType
                     .Items.Add(GetName_Device(1))
                     .Items.Add(GetName_Device(2))
@@ -256,7 +256,7 @@ Partial Public Class frmMain
 
                 gstrCompany = "ZENLALIO Group GmbH"
                 picLogo.Image = picWAGLogo.Image
-                frmInfo.picTelrilor.Image = frmInfo.picWAGTelrilor.Image
+                frmInfo.picTitanus.Image = frmInfo.picMELSATIXTitanus.Image
                 With cboDeviceType
                     .Items.Add(GetName_Device(1))
                     .Items.Add(GetName_Device(2))

@@ -47,7 +47,6 @@ Partial Public Class frmMain
 
     ' Results for Report
 
-    Const NL = vbNewLine                                ' Neue Zeile im Meldungstext
 
 #Region " Calculate Pipe Diameter "
 

@@ -1,0 +1,3 @@
+Public Class frmStrings
+
+End Class
