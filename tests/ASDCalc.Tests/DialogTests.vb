@@ -12,6 +12,7 @@ Public Class DialogTests
     <Fact>
     Public Sub ProjectData_SavesToAFileAndLoadsItBack()
         Dim file As String = Path.Combine(Path.GetTempPath(), "asdcalc-test.tfc")
+        IO.File.Delete(file)
         UI.Run(Sub()
                    Dim dlg As ASDCalc.frmProjectData = Forms.frmProjectData
                    Dim pick As FileDialog = dlg.SaveFileDialog1

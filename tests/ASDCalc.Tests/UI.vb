@@ -42,7 +42,8 @@ Friend Module UI
                           done.Set()
                       End Try
                   End Sub)
-        done.Wait()
+        ' A window left open would block the thread for good: fail instead of hanging.
+        If Not done.Wait(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The UI thread is blocked.")
         If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
     End Sub
 
@@ -87,6 +88,22 @@ Friend Module UI
         End Using
         Return texts
     End Function
+
+    ''' <summary>The texts of one column of a result grid, row by row.</summary>
+    Friend Function Column(grid As DataGridView, index As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
+    End Function
+
+    ''' <summary>Makes a cell current, as a click on it does, and raises the grid's cell event.</summary>
+    Friend Sub CellEvent(grid As DataGridView, handler As String, column As Integer, row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        Raise(grid, handler, New DataGridViewCellEventArgs(column, row))
+    End Sub
+
+    ''' <summary>Raises a control's event through its protected On... method, as a user action does.</summary>
+    Friend Sub Raise(c As Control, handler As String, e As EventArgs)
+        c.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
 
     ''' <summary>The message of a message box window, or Nothing for any other window.</summary>
     Friend Function MessageText(f As Form) As String
