@@ -7,14 +7,18 @@ Public Class DiameterTests
                }.Select(Function(p) p.Where(Function(d) d > 0).ToArray()).ToArray()
     End Function
 
-    ''' <summary>Presses the diameter button and returns the window it opened.</summary>
-    Private Shared Function PressDiameters() As Form
+    ''' <summary>Runs action and returns the window it opened, closed again.</summary>
+    Private Shared Function ShownBy(action As Action) As Form
         Dim shown As Form = Nothing
-        UI.Modal(Sub() Main.btnDiameters.PerformClick(), Sub(f)
-                                                             shown = f
-                                                             f.Close()
-                                                         End Sub)
+        UI.Modal(action, Sub(f)
+                             shown = f
+                             f.Close()
+                         End Sub)
         Return shown
+    End Function
+
+    Private Shared Function PressDiameters() As Form
+        Return ShownBy(Sub() Main.btnDiameters.PerformClick())
     End Function
 
     <Fact>
@@ -39,13 +43,8 @@ Public Class DiameterTests
                    Main.cboAsymPipeSystem.SelectedIndex = 1
                    Main.cboHolesPipe01.SelectedIndex = 4
                    Main.cboHolesPipe02.SelectedIndex = 2
-                   Dim shown As Form = Nothing
-                   UI.Modal(Sub() UI.CellEvent(Main.objPossiblePipe, "OnCellDoubleClick", 0, 0), Sub(f)
-                                                                                                     shown = f
-                                                                                                     f.Close()
-                                                                                                 End Sub)
                    Dim dlg As ASDCalc.frmDiameter = Forms.frmDiameter
-                   Assert.Same(dlg, shown)
+                   Assert.Same(dlg, ShownBy(Sub() UI.CellEvent(Main.objPossiblePipe, "OnCellDoubleClick", 0, 0)))
                    Assert.Equal({4.8F, 4.3F, 3.7F, 3.2F, 2.6F}, Diameters()(0))
                    Assert.Equal({4.8F, 3.7F, 2.6F}, Diameters()(1))
                    Assert.Equal(1, dlg.fraNote.Tag)
