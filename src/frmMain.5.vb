@@ -353,7 +353,7 @@ Partial Public Class frmMain
                     End If
                 Next UtilityClassIndex
                 'Are filters able to "service" the utility type
-                If (Possible = True) And (strUtility(0) <> "") And (strUtility(1) = "") And (strUtility(2) = "") And (strUtility(3) = "") And (strUtility(4) = "") Then
+                If (Possible = True) And ((strUtility(0) <> "") Or (strUtility(1) <> "") Or (strUtility(2) <> "") Or (strUtility(3) <> "") Or (strUtility(4) <> "")) Then
                     objPossibleAux.Rows.Add(strUtility(0), strUtility(1), strUtility(2), strUtility(3), strUtility(4))
                 End If
             End If

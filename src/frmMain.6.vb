@@ -656,7 +656,10 @@ Partial Public Class frmMain
                 Cursor = Cursors.Default
             Catch ex As Exception
                 Cursor = Cursors.Default
+                MsgBox(ex.Message, vbOKOnly + vbCritical, gAppName)
             End Try
+        Else
+            Cursor = Cursors.Default
         End If
 
     End Sub

@@ -193,6 +193,7 @@ Public Class frmProjectData
                     Exit Sub
                 End If
 
+                cboNumOfZeroLines.SelectedIndex = intNumOfZeroLines
                 txtSupervisor.Text = strFields(0)
                 txtCompany.Text = strFields(1)
                 txtLocation.Text = strFields(2)
@@ -200,14 +201,11 @@ Public Class frmProjectData
                 txtAddress1.Text = strFields(4)
                 txtAddress2.Text = strFields(5)
                 txtAddress3.Text = strFields(6)
-                cboNumOfZeroLines.SelectedIndex = intNumOfZeroLines
                 bAskSaving = False
 
             Catch ex As Exception
-                If bError Then
-                    MsgBox(Msg, MsgBoxStyle.Exclamation, frmMain.gAppName)
-                    Exit Sub
-                End If
+                MsgBox(Msg, MsgBoxStyle.Exclamation, frmMain.gAppName)
+                Exit Sub
             End Try
 
         End If

@@ -702,6 +702,7 @@ Public Class frmReport
         Dim pageImage As New System.Drawing.Imaging.Metafile(m_streams(m_currentPageIndex))
         ' Draws over PageBounds, the whole sheet, to match the zero margins in the device info.
         ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        pageImage.Dispose()
 
         m_currentPageIndex += 1
         ev.HasMorePages = (m_currentPageIndex < m_streams.Count)

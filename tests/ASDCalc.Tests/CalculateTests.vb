@@ -23,7 +23,10 @@ Public Class CalculateTests
                    Main.cboClass.SelectedIndex = 0
                    Main.cboNumberOfHoles.SelectedIndex = 0
                    Main.cboAux.SelectedIndex = 1
-                   Assert.Equal({Strings.Label16.Text}, UI.Column(Main.objPossibleAux, 0))
+                   ' Accessory records of one type, of two types and of OXY·SENS alone are each listed.
+                   Assert.Equal({Strings.Label16.Text, Strings.Label16.Text, ""}, UI.Column(Main.objPossibleAux, 0))
+                   Assert.Equal({"", Strings.Label14.Text, ""}, UI.Column(Main.objPossibleAux, 2))
+                   Assert.Equal({"", "", "OXY·SENS"}, UI.Column(Main.objPossibleAux, 4))
                    Assert.Equal({"49", "61", "77"}, UI.Column(Main.objPossiblePipe, 2))
                    Assert.True(Main.fraPipeAvailable.Visible)
                    Main.cboDeviceType.SelectedIndex = 1
