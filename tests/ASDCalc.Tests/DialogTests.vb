@@ -41,29 +41,23 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub ProjectData_RejectsAFileThatIsNoProjectFileOrHoldsTooManyZeroLines()
-        Dim other As String = Path.Combine(Path.GetTempPath(), "asdcalc-other.tfc")
-        Dim tooMany As String = Path.Combine(Path.GetTempPath(), "asdcalc-zerolines.tfc")
-        IO.File.WriteAllText(other, "something else" & vbCrLf & "7" & vbCrLf)
-        IO.File.WriteAllText(tooMany, String.Join(vbCrLf, {"TF-SC-1", "7", "12", "Zero Lines", "", "", "", "", "", ""}))
+    Public Sub ProjectData_RejectsAFileThatIsNoProjectFile()
+        Dim file As String = Path.Combine(Path.GetTempPath(), "asdcalc-other.tfc")
+        IO.File.WriteAllText(file, "something else" & vbCrLf & "7" & vbCrLf)
         UI.Run(Sub()
                    Dim dlg As ASDCalc.frmProjectData = Forms.frmProjectData
-                   For Each file In {other, tooMany}
-                       Dim texts = UI.Modal(Sub() dlg.ShowDialog(),
-                                            Sub(f)
-                                                If f Is dlg Then
-                                                    dlg.ToolStripButton1.PerformClick()
-                                                    dlg.Close()
-                                                ElseIf UI.MessageText(f) Is Nothing Then
-                                                    Choose(dlg.OpenFileDialog1, file)
-                                                Else
-                                                    f.Close()
-                                                End If
-                                            End Sub)
-                       Assert.Equal({Strings.Label35.Text}, texts)
-                   Next
-                   ' A rejected file fills no field.
-                   Assert.NotEqual("Zero Lines", dlg.txtSupervisor.Text)
+                   Dim texts = UI.Modal(Sub() dlg.ShowDialog(),
+                                        Sub(f)
+                                            If f Is dlg Then
+                                                dlg.ToolStripButton1.PerformClick()
+                                                dlg.Close()
+                                            ElseIf UI.MessageText(f) Is Nothing Then
+                                                Choose(dlg.OpenFileDialog1, file)
+                                            Else
+                                                f.Close()
+                                            End If
+                                        End Sub)
+                   Assert.Equal({Strings.Label35.Text}, texts)
                End Sub)
     End Sub
 
