@@ -1,5 +1,6 @@
 Option Strict Off
 Option Explicit On
+Imports System.Resources
 
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _

@@ -1,6 +1,0 @@
-Imports System.Resources
-
-Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
-End Class
