@@ -18,7 +18,7 @@ Public Class frmLimits
 
         ' If no name in 1 to 32 matches, mintDeviceNumber keeps its value from the last call, or 0
         ' on the first call, which falls to Case Else.
-        For intLoop = 1 To 32
+        For intLoop = 1 To frmMain.gNUM_OF_INDEX
             ' A device type must be selected, because ToString on a Nothing SelectedItem throws.
             If frmMain.cboDeviceType.SelectedItem.ToString = frmMain.GetName_Device(intLoop) Then
                 mintDeviceNumber = intLoop

@@ -38,7 +38,7 @@ Partial Public Class frmMain
         strTemp = cboDeviceType.SelectedItem.ToString
 
         'Translate name to index
-        For i = 1 To 32
+        For i = 1 To gNUM_OF_INDEX
             ' DeviceIndex stays 0 when no name matches. The check before the table loops catches
             ' that.
             If strTemp = GetName_Device(i) Then
@@ -51,7 +51,7 @@ Partial Public Class frmMain
         strTemp = cboFilter.SelectedItem.ToString
 
         'Translate name to index
-        For i = 1 To 32
+        For i = 1 To gNUM_OF_INDEX
             If strTemp = GetName_Filter(i) Then
                 FilterIndex = i
                 Exit For 'Current index available
@@ -62,7 +62,7 @@ Partial Public Class frmMain
         strTemp = cboAux.SelectedItem.ToString
 
         'Translate name to index
-        For i = 1 To 32
+        For i = 1 To gNUM_OF_INDEX
             If strTemp = GetName_UtilityClass(i) Then
                 UtilityClassIndex = i
                 Exit For 'Current index available
@@ -76,7 +76,7 @@ Partial Public Class frmMain
         strTemp = strTemp.Remove(1, strTemp.Length - 1)
 
         'Translate name to index
-        For i = 1 To 32
+        For i = 1 To gNUM_OF_INDEX
             If strTemp = GetName_SensClass(i) Then
                 SensClassIndex = i
                 Exit For 'Current index available
@@ -88,7 +88,7 @@ Partial Public Class frmMain
             strTemp = cboAsymPipeSystem.SelectedItem.ToString
 
             'Translate name to index
-            For i = 1 To 32
+            For i = 1 To gNUM_OF_INDEX
                 If strTemp = GetName_PipeForm(i) Then
                     PipeSystemIndex = i
                     Exit For 'Current index available
@@ -124,7 +124,7 @@ Partial Public Class frmMain
         HolesVirtualDevice = GetVirtualHoleNumber() 'virtual holes number
         ' Both counts index 32-element data by count - 1, so only 1 to 32 is accepted. 0 and -1
         ' come from unselected or unknown entries.
-        If HolesRealDevice <= 0 Or HolesRealDevice > 32 Or HolesVirtualDevice <= 0 Or HolesVirtualDevice > 32 Then
+        If HolesRealDevice <= 0 Or HolesRealDevice > mNUM_OF_PIPEHOLES Or HolesVirtualDevice <= 0 Or HolesVirtualDevice > mNUM_OF_PIPEHOLES Then
             btnDiameters.Enabled = False
             ReportPossible(False)
             Exit Sub
@@ -330,7 +330,7 @@ Partial Public Class frmMain
                     strUtility(UtilityClassIndex) = ""
                 Next
                 'Being stepping through utility
-                For UtilityClassIndex = 0 To 5
+                For UtilityClassIndex = 0 To mNUM_OF_UTILITIES - 1
                     i = PipeUtiliy(UtilityIndex).Utility(UtilityClassIndex)
                     If i > 0 Then
                         Possible = True
@@ -390,7 +390,7 @@ Partial Public Class frmMain
         strTemp = cboDeviceType.SelectedItem.ToString
 
         'Translate name to index
-        For i = 1 To 32
+        For i = 1 To gNUM_OF_INDEX
             If strTemp = GetName_Device(i) Then
                 DeviceNumber = i
                 Exit For 'Current index available
@@ -398,7 +398,7 @@ Partial Public Class frmMain
         Next i
 
         'Obtain name of asymmetric pipe system
-        For i = 1 To 32
+        For i = 1 To gNUM_OF_INDEX
             If strPipeForm = GetName_PipeForm(i) Then
                 PipeSystemIndex = i
                 Exit For 'Current index available
@@ -417,7 +417,7 @@ Partial Public Class frmMain
         End If
 
         'Dimension each pipe of given holes to zero
-        For i = 0 To 17
+        For i = 0 To mNUM_OF_DIAMETERS - 1
             gsngDiameterPipe01(i) = 0
             gsngDiameterPipe02(i) = 0
             gsngDiameterPipe03(i) = 0
@@ -486,7 +486,7 @@ Partial Public Class frmMain
         ' the sum of all eight hole arguments, so pipes outside the chosen system must be passed 0
         ' holes or the mismatch warning appears. Each array read here must hold at least 18
         ' entries.
-        For i = 0 To 17
+        For i = 0 To mNUM_OF_DIAMETERS - 1
             If gsngDiameterPipe01(i) > 0 Then DiaArrayIndex = DiaArrayIndex + 1
             If gsngDiameterPipe02(i) > 0 Then DiaArrayIndex = DiaArrayIndex + 1
             If gsngDiameterPipe03(i) > 0 Then DiaArrayIndex = DiaArrayIndex + 1
@@ -544,7 +544,7 @@ Partial Public Class frmMain
             If Possible = True Then
                 ' Pipe form is matched by its display name, not by index.
                 If strPipeForm = GetName_PipeForm(IpDiameter(DiaStructIndex).PipeForm) Then
-                    For DiaArrayIndex = 0 To 17
+                    For DiaArrayIndex = 0 To mNUM_OF_DIAMETERS - 1
                         DiaArray(DiaArrayIndex) = IpDiameter(DiaStructIndex).Diameter(DiaArrayIndex)
                     Next DiaArrayIndex
                 End If

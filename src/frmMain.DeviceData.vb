@@ -161,7 +161,7 @@ Partial Public Class frmMain
 
             ' redim the array with in the array
             For intPos = 0 To (intNumOfSections - 1)
-                ReDim mPipeSytem(intPos).PipeLen(0 To 31)
+                ReDim mPipeSytem(intPos).PipeLen(0 To mNUM_OF_PIPEHOLES - 1)
             Next
 
             ' The Int16 lengths sit at 9 + 2 * i within a record, so length 31 uses bytes 71 and
@@ -173,7 +173,7 @@ Partial Public Class frmMain
                 mPipeSytem(intPos).UtilityClass = mbytFilePipeSystem((intPos * intSize) + 3)
                 mPipeSytem(intPos).FanVoltage = System.BitConverter.ToSingle(mbytFilePipeSystem, (intPos * intSize) + 4)
                 mPipeSytem(intPos).PipeForm = mbytFilePipeSystem((intPos * intSize) + 8)
-                For intIndex = 0 To 31
+                For intIndex = 0 To mNUM_OF_PIPEHOLES - 1
                     mPipeSytem(intPos).PipeLen(intIndex) = System.BitConverter.ToInt16(mbytFilePipeSystem, (intPos * intSize) + 9 + (intIndex * 2))
                 Next
             Next
@@ -187,7 +187,7 @@ Partial Public Class frmMain
 
             ' redim the array with in the array
             For intPos = 0 To (intNumOfSections - 1)
-                ReDim mSensitivity(intPos).SensClass(0 To 31)
+                ReDim mSensitivity(intPos).SensClass(0 To mNUM_OF_PIPEHOLES - 1)
             Next
 
             For intPos = 0 To (intNumOfSections - 1)
@@ -197,7 +197,7 @@ Partial Public Class frmMain
                 ' The Single at offset 3 is not 4-aligned; BitConverter reads from any offset.
                 mSensitivity(intPos).Sensitivity = System.BitConverter.ToSingle(mbytFileSenstivity, (intPos * intSize) + 3)
                 mSensitivity(intPos).ModuleType = mbytFileSenstivity((intPos * intSize) + 7)
-                For intIndex = 0 To 31
+                For intIndex = 0 To mNUM_OF_PIPEHOLES - 1
                     mSensitivity(intPos).SensClass(intIndex) = mbytFileSenstivity((intPos * intSize) + 8 + intIndex)
                 Next
             Next
@@ -221,7 +221,7 @@ Partial Public Class frmMain
                 Dim pipe(intNumOfSections - 1) As StructPipeUtility
 
                 For intPos = 0 To (intNumOfSections - 1)
-                    ReDim pipe(intPos).Utility(5)
+                    ReDim pipe(intPos).Utility(mNUM_OF_UTILITIES - 1)
                 Next
 
                 For intPos = 0 To (intNumOfSections - 1)
@@ -229,7 +229,7 @@ Partial Public Class frmMain
                     pipe(intPos).DeviceNumber = bytBuffer((intPos * intSize) + 1)
                     pipe(intPos).FilterClass = bytBuffer((intPos * intSize) + 2)
                     pipe(intPos).UtilityClass = bytBuffer((intPos * intSize) + 3)
-                    For intIndex = 0 To 5
+                    For intIndex = 0 To mNUM_OF_UTILITIES - 1
                         pipe(intPos).Utility(intIndex) = bytBuffer((intPos * intSize) + 4 + intIndex)
                     Next
                 Next
@@ -269,7 +269,7 @@ Partial Public Class frmMain
                     ip(intPos).DeviceNumber = bytBuffer3((intPos * intSize) + 1)
                     ip(intPos).PipeForm = bytBuffer3((intPos * intSize) + 2)
                     ip(intPos).NumOfHoles = bytBuffer3((intPos * intSize) + 3)
-                    For intIndex = 0 To 17
+                    For intIndex = 0 To mNUM_OF_DIAMETERS - 1
                         ip(intPos).Diameter(intIndex) = System.BitConverter.ToSingle(bytBuffer3, (intPos * intSize) + 4 + (intIndex * 4))
                     Next
                 Next
@@ -322,7 +322,7 @@ Partial Public Class frmMain
         Dim intDevice As Integer
 
         ' get the device number
-        For intCounter = 1 To 32
+        For intCounter = 1 To gNUM_OF_INDEX
             If strDeviceName = GetName_Device(intCounter) Then
                 intDevice = intCounter
                 Exit For
@@ -359,9 +359,9 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub SetupAsymPipeSystem()
         Dim intCounter As Integer
-        Dim mstrArray(31) As String
+        Dim mstrArray(mNUM_OF_PIPEHOLES - 1) As String
 
-        For intCounter = 1 To 32
+        For intCounter = 1 To mNUM_OF_PIPEHOLES
             ' The Integer is converted to its string form, so index 0 holds "1" and index 31 holds
             ' "32".
             mstrArray(intCounter - 1) = intCounter
@@ -407,21 +407,21 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub Setup001()
         Dim intCounter As Integer
-        Dim mstrArray(31) As String
+        Dim mstrArray(mNUM_OF_PIPEHOLES - 1) As String
 
         mblnStartUp = True
 
-        For intCounter = 1 To 32
+        For intCounter = 1 To mNUM_OF_PIPEHOLES
             mstrArray(intCounter - 1) = intCounter
         Next
 
         ' fill filter combo boxes
         With cboFilter
             .Items.Clear()
-            ' The selector is the constant 4, so this branch runs and lists filters 1, 2 and 5.
+            ' gCOMP is COMP.HON, so this branch runs and lists filters 1, 2 and 5.
             ' List positions are not filter numbers here: position 2 holds filter 5.
-            Select Case 4
-                Case 4
+            Select Case gCOMP
+                Case COMP.HON
                     .Items.Add(GetName_Filter(1))
                     .Items.Add(GetName_Filter(2))
                     .Items.Add(GetName_Filter(5))
@@ -440,8 +440,8 @@ Partial Public Class frmMain
         With cboAux
             .Items.Clear()
             ' Positions 0 and 1 hold utility classes 1 and 3.
-            Select Case 4
-                Case 4
+            Select Case gCOMP
+                Case COMP.HON
                     .Items.Add(GetName_UtilityClass(1))
                     .Items.Add(GetName_UtilityClass(3))
                 Case Else
@@ -497,19 +497,19 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub Setup002()
         Dim intCounter As Integer
-        Dim mstrArray(31) As String
+        Dim mstrArray(mNUM_OF_PIPEHOLES - 1) As String
 
         mblnStartUp = True
 
-        For intCounter = 1 To 32
+        For intCounter = 1 To mNUM_OF_PIPEHOLES
             mstrArray(intCounter - 1) = intCounter
         Next
 
         ' fill filter combo boxes
         With cboFilter
             .Items.Clear()
-            Select Case 4
-                Case 4
+            Select Case gCOMP
+                Case COMP.HON
                     .Items.Add(GetName_Filter(1))
                     .Items.Add(GetName_Filter(2))
                     .Items.Add(GetName_Filter(5))
@@ -526,8 +526,8 @@ Partial Public Class frmMain
         ' fill utilty class combo boxes
         With cboAux
             .Items.Clear()
-            Select Case 4
-                Case 4
+            Select Case gCOMP
+                Case COMP.HON
                     .Items.Add(GetName_UtilityClass(1))
                     .Items.Add(GetName_UtilityClass(3))
                 Case Else
@@ -579,11 +579,11 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub Setup003()
         Dim intCounter As Integer
-        Dim mstrArray(31) As String
+        Dim mstrArray(mNUM_OF_PIPEHOLES - 1) As String
 
         mblnStartUp = True
 
-        For intCounter = 1 To 32
+        For intCounter = 1 To mNUM_OF_PIPEHOLES
             mstrArray(intCounter - 1) = intCounter
         Next
 
@@ -647,11 +647,11 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub Setup004()
         Dim intCounter As Integer
-        Dim mstrArray(31) As String
+        Dim mstrArray(mNUM_OF_PIPEHOLES - 1) As String
 
         mblnStartUp = True
 
-        For intCounter = 1 To 32
+        For intCounter = 1 To mNUM_OF_PIPEHOLES
             mstrArray(intCounter - 1) = intCounter
         Next
 
@@ -712,11 +712,11 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub Setup005()
         Dim intCounter As Integer
-        Dim mstrArray(31) As String
+        Dim mstrArray(mNUM_OF_PIPEHOLES - 1) As String
 
         mblnStartUp = True
 
-        For intCounter = 1 To 32
+        For intCounter = 1 To mNUM_OF_PIPEHOLES
             mstrArray(intCounter - 1) = intCounter
         Next
 
@@ -777,11 +777,11 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub Setup006()
         Dim intCounter As Integer
-        Dim mstrArray(31) As String
+        Dim mstrArray(mNUM_OF_PIPEHOLES - 1) As String
 
         mblnStartUp = True
 
-        For intCounter = 1 To 32
+        For intCounter = 1 To mNUM_OF_PIPEHOLES
             mstrArray(intCounter - 1) = intCounter
         Next
 

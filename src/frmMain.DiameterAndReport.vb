@@ -125,7 +125,7 @@ Partial Public Class frmMain
             If IsNothing(strForm) Then Return False
             ' If no pipe form name matches, intGerateklasse stays 0 and Case Else returns False
             ' without a message.
-            For i = 1 To 32
+            For i = 1 To gNUM_OF_INDEX
                 If strForm = GetName_PipeForm(i) Then
                     intGerateklasse = i
                     Exit For
@@ -235,7 +235,7 @@ Partial Public Class frmMain
             ' gates this step.
             strForm = cboAsymPipeSystem.SelectedItem.ToString
             If IsNothing(strForm) Then Return False
-            For i = 1 To 32
+            For i = 1 To gNUM_OF_INDEX
                 If strForm = GetName_PipeForm(i) Then
                     intGerateklasse = i
                     Exit For
@@ -410,7 +410,7 @@ Partial Public Class frmMain
         ' Read type of pipe
         strForm = cboAsymPipeSystem.SelectedItem.ToString
         If IsNothing(strForm) Then Return False
-        For i = 1 To 32
+        For i = 1 To gNUM_OF_INDEX
             If strForm = GetName_PipeForm(i) Then
                 intGerateklasse = i
                 Exit For
@@ -465,7 +465,7 @@ Partial Public Class frmMain
         intvMin = 0
         ' Despite their names, intvMin collects the largest count and intvMax the smallest.
         ' intvMax starts at 32, so counts above 32 never lower it.
-        intvMax = 32
+        intvMax = mNUM_OF_PIPEHOLES
         With intvMin
             If h1 > 0 Then
                 If h1 < intvMax Then intvMax = h1
@@ -599,7 +599,7 @@ Partial Public Class frmMain
         Dim strD As String
         Dim i As Integer
         strD = cboDeviceType.SelectedItem.ToString
-        For i = 1 To 32
+        For i = 1 To gNUM_OF_INDEX
             If strD = GetName_Device(i) Then
                 intDevice = i
                 Exit For

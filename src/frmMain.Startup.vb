@@ -191,7 +191,7 @@ Partial Public Class frmMain
         fraPipeNotAvailable.Top = 541
 
         ' Set Component Choice
-        CompChoice(4)
+        CompChoice(gCOMP)
 
         ' Start of programm
 
@@ -221,7 +221,7 @@ Partial Public Class frmMain
         Select Case intCompany
             ' Cases 2 and 3 set gstrCompany to "OEM" and leave gstrCompanyHon unchanged; only case
             ' 4 sets gstrCompanyHon.
-            Case 2
+            Case COMP.BOS
 
                 gstrCompany = "OEM"
                 picLogo.Image = picBOSLogo.Image
@@ -231,7 +231,7 @@ Partial Public Class frmMain
                     .Items.Add(GetName_Device(5))
                 End With
 
-            Case 3
+            Case COMP.ESS
 
                 gstrCompany = "OEM"
                 picLogo.Image = picESSLogo.Image
@@ -240,7 +240,7 @@ Partial Public Class frmMain
                     .Items.Add(GetName_Device(6))
                 End With
 
-            Case 4
+            Case COMP.HON
 
                 gstrCompany = "ZENLALIO Group GmbH"
                 gstrCompanyHon = "Honeywell"

@@ -119,7 +119,7 @@ Partial Public Class frmMain
     ''' Being a Const, this is fixed at compile time, so switching between the listed variants needs
     ''' a rebuild.
     ''' </summary>
-    Friend Const gCOMP As Integer = 4 '1 = mono industrial; 2 = mono medical; 3 = color industrial; 4 = color medical
+    Friend Const gCOMP As Integer = COMP.HON 'company variant, a COMP value
 
     ''' <summary>
     ''' A CR+LF pair, the Windows line break for text shown or written by the form.

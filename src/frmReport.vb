@@ -177,7 +177,7 @@ Public Class frmReport
             .lblFreeText(15) = mstrPrintDate
 
             'Umwandlung von .gstrResult_DeviceName (lbl.Text) in Nummer
-            For lngCounter = 1 To 32
+            For lngCounter = 1 To frmMain.gNUM_OF_INDEX
                 ' Matches the name against devices 1 to 32. With no match, mintDeviceNumber keeps
                 ' its value from an earlier build, or 0 on the first.
                 If frmMain.gstrResult_DeviceName = frmMain.GetName_Device(lngCounter) Then
