@@ -961,12 +961,12 @@ Partial Public Class frmMain
     'Change the cell data representation as specified in the
     'handler by the e.Value property.
     Private Sub objPossibleSens_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles objPossibleSens.CellFormatting
-        Dim sorter As String = TryCast(e.Value, String)
+        Dim strValue As String = TryCast(e.Value, String)
         ' Non-string values, such as numbers, are left as they are.
-        If sorter Is Nothing Then
+        If strValue Is Nothing Then
             Exit Sub
         End If
-        Select Case sorter
+        Select Case strValue
             Case mINFO 'information link
                 e.Value = picInfo.Image
             Case mEMPTY
@@ -977,11 +977,11 @@ Partial Public Class frmMain
     'Change the cell data representation as specified in the
     'handler by the e.Value property.
     Private Sub objPossiblePipe_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles objPossiblePipe.CellFormatting
-        Dim sorter As String = TryCast(e.Value, String)
-        If sorter Is Nothing Then
+        Dim strValue As String = TryCast(e.Value, String)
+        If strValue Is Nothing Then
             Exit Sub
         End If
-        Select Case sorter
+        Select Case strValue
             Case mINFO 'information link
                 e.Value = picInfo.Image
             Case mEMPTY

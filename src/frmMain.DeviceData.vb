@@ -245,17 +245,17 @@ Partial Public Class frmMain
 
             ' ip dimater
             intSize = 76
-            Dim bytBuffer3() As Byte = mbytFileIpDiameter_01
+            Dim bytDiameterBuffer() As Byte = mbytFileIpDiameter_01
             For intSection = 0 To 4
                 Select Case intSection
-                    Case 0 : bytBuffer3 = mbytFileIpDiameter_01
-                    Case 1 : bytBuffer3 = mbytFileIpDiameter_02
-                    Case 2 : bytBuffer3 = mbytFileIpDiameter_03
-                    Case 3 : bytBuffer3 = mbytFileIpDiameter_04
-                    Case 4 : bytBuffer3 = mbytFileIpDiameter_05
+                    Case 0 : bytDiameterBuffer = mbytFileIpDiameter_01
+                    Case 1 : bytDiameterBuffer = mbytFileIpDiameter_02
+                    Case 2 : bytDiameterBuffer = mbytFileIpDiameter_03
+                    Case 3 : bytDiameterBuffer = mbytFileIpDiameter_04
+                    Case 4 : bytDiameterBuffer = mbytFileIpDiameter_05
                 End Select
                 ' The record size is 76 = four header bytes + 18 Singles (4 + 72).
-                intNumOfSections = bytBuffer3.Length / intSize
+                intNumOfSections = bytDiameterBuffer.Length / intSize
                 Dim ip(intNumOfSections - 1) As StructIpDiameter
 
                 For intPos = 0 To (intNumOfSections - 1)
@@ -265,12 +265,12 @@ Partial Public Class frmMain
                 Next
 
                 For intPos = 0 To (intNumOfSections - 1)
-                    ip(intPos).Valid = bytBuffer3((intPos * intSize) + 0)
-                    ip(intPos).DeviceNumber = bytBuffer3((intPos * intSize) + 1)
-                    ip(intPos).PipeForm = bytBuffer3((intPos * intSize) + 2)
-                    ip(intPos).NumOfHoles = bytBuffer3((intPos * intSize) + 3)
+                    ip(intPos).Valid = bytDiameterBuffer((intPos * intSize) + 0)
+                    ip(intPos).DeviceNumber = bytDiameterBuffer((intPos * intSize) + 1)
+                    ip(intPos).PipeForm = bytDiameterBuffer((intPos * intSize) + 2)
+                    ip(intPos).NumOfHoles = bytDiameterBuffer((intPos * intSize) + 3)
                     For intIndex = 0 To mNUM_OF_DIAMETERS - 1
-                        ip(intPos).Diameter(intIndex) = System.BitConverter.ToSingle(bytBuffer3, (intPos * intSize) + 4 + (intIndex * 4))
+                        ip(intPos).Diameter(intIndex) = System.BitConverter.ToSingle(bytDiameterBuffer, (intPos * intSize) + 4 + (intIndex * 4))
                     Next
                 Next
 

@@ -112,9 +112,9 @@ Partial Public Class frmMain
         ' order; with nothing selected the count is 0.
         Dim intNumOf As Integer = cboNumberOfHoles.SelectedIndex + 1
         Dim h1, h2, h3, h4, h5, h6, h7, h8 As Integer
-        Dim fraction As Double
-        Dim intpermutation, intnPermutation As Integer
-        Dim intGerateklasse As Integer
+        Dim remainder As Double
+        Dim intHoleSum, intHolesPerBranch As Integer
+        Dim intPipeForm As Integer
         Dim bBohrung As Boolean
         Dim strForm As String
         Dim i As Integer
@@ -123,11 +123,11 @@ Partial Public Class frmMain
             Dim intRow As Integer = objPossiblePipe.CurrentCell.RowIndex
             strForm = (objPossiblePipe.Rows(intRow).Cells(0).Value).ToString
             If IsNothing(strForm) Then Return False
-            ' If no pipe form name matches, intGerateklasse stays 0 and Case Else returns False
+            ' If no pipe form name matches, intPipeForm stays 0 and Case Else returns False
             ' without a message.
             For i = 1 To gNUM_OF_INDEX
                 If strForm = GetName_PipeForm(i) Then
-                    intGerateklasse = i
+                    intPipeForm = i
                     Exit For
                 End If
             Next i
@@ -137,8 +137,8 @@ Partial Public Class frmMain
             Return False
         End If
         ' This is set before the form is validated, so a failed match still stores 0.
-        gintPipeForm = intGerateklasse
-        Select Case intGerateklasse
+        gintPipeForm = intPipeForm
+        Select Case intPipeForm
 
             Case 1              ' I-Geraete
                 h1 = intNumOf
@@ -146,62 +146,62 @@ Partial Public Class frmMain
             ' The remainder goes to the first branches. For example, 7 holes on a U pipe give h1 =
             ' 4 and h2 = 3.
             Case 2              ' U-Geraete
-                fraction = intNumOf Mod 2
-                intnPermutation = intNumOf \ 2
-                h1 = intnPermutation
-                h2 = intnPermutation
-                If fraction >= 1 Then h1 = h1 + 1
-                intpermutation = h1 + h2
+                remainder = intNumOf Mod 2
+                intHolesPerBranch = intNumOf \ 2
+                h1 = intHolesPerBranch
+                h2 = intHolesPerBranch
+                If remainder >= 1 Then h1 = h1 + 1
+                intHoleSum = h1 + h2
                 ' The branch counts always add up to intNumOf, so this only fires when there are
                 ' fewer holes than branches and one branch would get none.
-                If intpermutation < 2 Then bBohrung = True
+                If intHoleSum < 2 Then bBohrung = True
 
             Case 3              ' L/M-Geraete
-                fraction = intNumOf Mod 3
-                intnPermutation = intNumOf \ 3
-                h1 = intnPermutation
-                h2 = intnPermutation
-                h3 = intnPermutation
-                If fraction >= 1 Then h1 = h1 + 1
-                If fraction >= 2 Then h2 = h2 + 1
-                intpermutation = h1 + h2 + h3
-                If intpermutation < 3 Then bBohrung = True
+                remainder = intNumOf Mod 3
+                intHolesPerBranch = intNumOf \ 3
+                h1 = intHolesPerBranch
+                h2 = intHolesPerBranch
+                h3 = intHolesPerBranch
+                If remainder >= 1 Then h1 = h1 + 1
+                If remainder >= 2 Then h2 = h2 + 1
+                intHoleSum = h1 + h2 + h3
+                If intHoleSum < 3 Then bBohrung = True
 
             Case 4              ' zweifach-U-Geraete
-                fraction = intNumOf Mod 4
-                intnPermutation = intNumOf \ 4
-                h1 = intnPermutation
-                h2 = intnPermutation
-                h3 = intnPermutation
-                h4 = intnPermutation
-                If fraction >= 1 Then h1 = h1 + 1
-                If fraction >= 2 Then h2 = h2 + 1
-                If fraction >= 3 Then h3 = h3 + 1
-                intpermutation = h1 + h2 + h3 + h4
-                If intpermutation < 4 Then bBohrung = True
+                remainder = intNumOf Mod 4
+                intHolesPerBranch = intNumOf \ 4
+                h1 = intHolesPerBranch
+                h2 = intHolesPerBranch
+                h3 = intHolesPerBranch
+                h4 = intHolesPerBranch
+                If remainder >= 1 Then h1 = h1 + 1
+                If remainder >= 2 Then h2 = h2 + 1
+                If remainder >= 3 Then h3 = h3 + 1
+                intHoleSum = h1 + h2 + h3 + h4
+                If intHoleSum < 4 Then bBohrung = True
 
             ' Eight branches here. For example, 19 holes give 19 \ 8 = 2 with remainder 3, so h1
             ' to h3 get 3 and h4 to h8 get 2, which is 19 in total.
             Case 5              ' vierfach-U-Geraete
-                fraction = intNumOf Mod 8
-                intnPermutation = intNumOf \ 8
-                h1 = intnPermutation
-                h2 = intnPermutation
-                h3 = intnPermutation
-                h4 = intnPermutation
-                h5 = intnPermutation
-                h6 = intnPermutation
-                h7 = intnPermutation
-                h8 = intnPermutation
-                If fraction >= 1 Then h1 = h1 + 1
-                If fraction >= 2 Then h2 = h2 + 1
-                If fraction >= 3 Then h3 = h3 + 1
-                If fraction >= 4 Then h4 = h4 + 1
-                If fraction >= 5 Then h5 = h5 + 1
-                If fraction >= 6 Then h6 = h6 + 1
-                If fraction >= 7 Then h7 = h7 + 1
-                intpermutation = h1 + h2 + h3 + h4 + h5 + h6 + h7 + h8
-                If intpermutation < 8 Then bBohrung = True
+                remainder = intNumOf Mod 8
+                intHolesPerBranch = intNumOf \ 8
+                h1 = intHolesPerBranch
+                h2 = intHolesPerBranch
+                h3 = intHolesPerBranch
+                h4 = intHolesPerBranch
+                h5 = intHolesPerBranch
+                h6 = intHolesPerBranch
+                h7 = intHolesPerBranch
+                h8 = intHolesPerBranch
+                If remainder >= 1 Then h1 = h1 + 1
+                If remainder >= 2 Then h2 = h2 + 1
+                If remainder >= 3 Then h3 = h3 + 1
+                If remainder >= 4 Then h4 = h4 + 1
+                If remainder >= 5 Then h5 = h5 + 1
+                If remainder >= 6 Then h6 = h6 + 1
+                If remainder >= 7 Then h7 = h7 + 1
+                intHoleSum = h1 + h2 + h3 + h4 + h5 + h6 + h7 + h8
+                If intHoleSum < 8 Then bBohrung = True
 
             Case Else
                 Return False
@@ -224,7 +224,7 @@ Partial Public Class frmMain
     Private Function GetDiameterAsymmetric() As Boolean
 
         Dim strForm As String
-        Dim i, intGerateklasse As Integer
+        Dim i, intPipeForm As Integer
         Dim h1, h2, h3, h4, h5, h6, h7, h8 As Integer
         Dim bBohrung As Boolean
 
@@ -237,7 +237,7 @@ Partial Public Class frmMain
             If IsNothing(strForm) Then Return False
             For i = 1 To gNUM_OF_INDEX
                 If strForm = GetName_PipeForm(i) Then
-                    intGerateklasse = i
+                    intPipeForm = i
                     Exit For
                 End If
             Next i
@@ -246,8 +246,8 @@ Partial Public Class frmMain
             MsgBox(mstrMessage, vbOKOnly + vbExclamation, gAppName)
             Return False
         End If
-        gintPipeForm = intGerateklasse
-        Select Case intGerateklasse
+        gintPipeForm = intPipeForm
+        Select Case intPipeForm
 
             Case 1          ' I-Geraete
                 ' SelectedItem is converted implicitly, and a combo with no selection counts as 0
@@ -307,7 +307,7 @@ Partial Public Class frmMain
     Private Sub AsymPipeSystemUpdate()
 
         Dim strForm As String
-        Dim i, intGerateklasse As Integer
+        Dim i, intPipeForm As Integer
 
         If chkPipeAsym.Checked Then
 
@@ -315,9 +315,9 @@ Partial Public Class frmMain
             ' There is no Exit For, so the last matching name wins. With no match none of the
             ' cases runs, and the combos keep their previous visibility.
             For i = 1 To 5
-                If strForm = GetName_PipeForm(i) Then intGerateklasse = i
+                If strForm = GetName_PipeForm(i) Then intPipeForm = i
             Next i
-            Select Case intGerateklasse                ' Rohrform einlesen
+            Select Case intPipeForm                ' Rohrform einlesen
                 Case 1                                                  ' "I-Geraete
                     cboHolesPipe01.Visible = True
                     cboHolesPipe02.Visible = False
@@ -404,7 +404,7 @@ Partial Public Class frmMain
         Dim h1, h2, h3, h4, h5, h6, h7, h8 As Integer
         Dim bBohrung As Boolean
         Dim strForm As String
-        Dim i, intGerateklasse As Integer
+        Dim i, intPipeForm As Integer
         Dim intvMin, intvMax, intvDiff, intvDurch As Integer
 
         ' Read type of pipe
@@ -412,11 +412,11 @@ Partial Public Class frmMain
         If IsNothing(strForm) Then Return False
         For i = 1 To gNUM_OF_INDEX
             If strForm = GetName_PipeForm(i) Then
-                intGerateklasse = i
+                intPipeForm = i
                 Exit For
             End If
         Next i
-        Select Case intGerateklasse                             ' Read and check holes
+        Select Case intPipeForm                             ' Read and check holes
 
             Case 1                                              ' I-Geraete
                 h1 = cboHolesPipe01.SelectedItem
@@ -462,49 +462,48 @@ Partial Public Class frmMain
         If bBohrung Then Return False
 
         ' Check for asymmetric
-        intvMin = 0
-        ' Despite their names, intvMin collects the largest count and intvMax the smallest.
-        ' intvMax starts at 32, so counts above 32 never lower it.
-        intvMax = mNUM_OF_PIPEHOLES
-        With intvMin
+        intvMax = 0
+        ' intvMin starts at 32, so counts above 32 never lower it.
+        intvMin = mNUM_OF_PIPEHOLES
+        With intvMax
             If h1 > 0 Then
-                If h1 < intvMax Then intvMax = h1
-                If h1 > intvMin Then intvMin = h1
+                If h1 < intvMin Then intvMin = h1
+                If h1 > intvMax Then intvMax = h1
             End If
             If h2 > 0 Then
-                If h2 < intvMax Then intvMax = h2
-                If h2 > intvMin Then intvMin = h2
+                If h2 < intvMin Then intvMin = h2
+                If h2 > intvMax Then intvMax = h2
             End If
             If h3 > 0 Then
-                If h3 < intvMax Then intvMax = h3
-                If h3 > intvMin Then intvMin = h3
+                If h3 < intvMin Then intvMin = h3
+                If h3 > intvMax Then intvMax = h3
             End If
             If h4 > 0 Then
-                If h4 < intvMax Then intvMax = h4
-                If h4 > intvMin Then intvMin = h4
+                If h4 < intvMin Then intvMin = h4
+                If h4 > intvMax Then intvMax = h4
             End If
             If h5 > 0 Then
-                If h5 < intvMax Then intvMax = h5
-                If h5 > intvMin Then intvMin = h5
+                If h5 < intvMin Then intvMin = h5
+                If h5 > intvMax Then intvMax = h5
             End If
             If h6 > 0 Then
-                If h6 < intvMax Then intvMax = h6
-                If h6 > intvMin Then intvMin = h6
+                If h6 < intvMin Then intvMin = h6
+                If h6 > intvMax Then intvMax = h6
             End If
             If h7 > 0 Then
-                If h7 < intvMax Then intvMax = h7
-                If h7 > intvMin Then intvMin = h7
+                If h7 < intvMin Then intvMin = h7
+                If h7 > intvMax Then intvMax = h7
             End If
             If h8 > 0 Then
-                If h8 < intvMax Then intvMax = h8
-                If h8 > intvMin Then intvMin = h8
+                If h8 < intvMin Then intvMin = h8
+                If h8 > intvMax Then intvMax = h8
             End If
         End With
-        intvDiff = intvMin - intvMax
-        intvDurch = intvMax * 2
+        intvDiff = intvMax - intvMin
+        intvDurch = intvMin * 2
         ' For example, 3, 5 and 6 holes give 3 * 2 = 6 >= 6, which is accepted. 3 and 7 holes give
         ' 6 < 7, which is rejected.
-        If intvDurch >= intvMin Then Return True
+        If intvDurch >= intvMax Then Return True
         Return False
 
     End Function
@@ -677,10 +676,11 @@ Partial Public Class frmMain
     Private Sub SpracheToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SpracheToolStripMenuItem.Click
 
         ' Call Sprache
-        Dim byte_take As Byte
-        ' If the setting cannot be read, byte_take stays 0 and is compared against the new value.
+        Dim bytCultureNumber As Byte
+        ' If the setting cannot be read, bytCultureNumber stays 0 and is compared against the
+        ' new value.
         Try
-            byte_take = My.Settings.CultureNumber
+            bytCultureNumber = My.Settings.CultureNumber
         Catch ex As Exception
         End Try
 
@@ -690,7 +690,7 @@ Partial Public Class frmMain
         Try
             ' The restart dialog appears only when the language dialog changed the stored culture
             ' number.
-            If byte_take <> My.Settings.CultureNumber Then
+            If bytCultureNumber <> My.Settings.CultureNumber Then
                 My.Computer.Audio.PlaySystemSound(Asterisk)
                 frmRestart.ShowDialog()
             End If

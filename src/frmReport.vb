@@ -54,7 +54,7 @@ Public Class frmReport
         Dim lngCounter As Integer
 
         Dim strTMP As String
-        Dim strTMP_Label67 As String
+        Dim strTMP_Label72 As String
         Dim astrTMP() As String
 
         Dim strDeviceFamily As String = "Artikel Nummer 12345"
@@ -186,7 +186,7 @@ Public Class frmReport
                 End If
             Next
 
-            strTMP_Label67 = frmStrings.Label72.Text
+            strTMP_Label72 = frmStrings.Label72.Text
 
             ' The digits 1, 2 and 3 in Label72 are replaced per device, and any other occurrence
             ' of those digits in the text is replaced too. Example: "1 2 3" becomes "9 0 " for
@@ -194,37 +194,37 @@ Public Class frmReport
             Select Case mintDeviceNumber
 
                 Case 1 'DM
-                    strTMP_Label67 = strTMP_Label67.Replace("1", "9")
-                    strTMP_Label67 = strTMP_Label67.Replace("2", "0")
-                    strTMP_Label67 = strTMP_Label67.Replace("3", "")
+                    strTMP_Label72 = strTMP_Label72.Replace("1", "9")
+                    strTMP_Label72 = strTMP_Label72.Replace("2", "0")
+                    strTMP_Label72 = strTMP_Label72.Replace("3", "")
 
                 Case 2 'DM EXP
-                    strTMP_Label67 = strTMP_Label67.Replace("1", "9")
-                    strTMP_Label67 = strTMP_Label67.Replace("2", "0")
-                    strTMP_Label67 = strTMP_Label67.Replace("3", "")
+                    strTMP_Label72 = strTMP_Label72.Replace("1", "9")
+                    strTMP_Label72 = strTMP_Label72.Replace("2", "0")
+                    strTMP_Label72 = strTMP_Label72.Replace("3", "")
 
                 Case 3 'TM
 
 
                     'Region 10_TM
-                    strTMP_Label67 = strTMP_Label67.Replace("1", "1")
-                    strTMP_Label67 = strTMP_Label67.Replace("2", "0")
-                    strTMP_Label67 = strTMP_Label67.Replace("3", "5")
+                    strTMP_Label72 = strTMP_Label72.Replace("1", "1")
+                    strTMP_Label72 = strTMP_Label72.Replace("2", "0")
+                    strTMP_Label72 = strTMP_Label72.Replace("3", "5")
 
                 Case 4 'ABS
-                    strTMP_Label67 = strTMP_Label67.Replace("1", "9")
-                    strTMP_Label67 = strTMP_Label67.Replace("2", "0")
-                    strTMP_Label67 = strTMP_Label67.Replace("3", "")
+                    strTMP_Label72 = strTMP_Label72.Replace("1", "9")
+                    strTMP_Label72 = strTMP_Label72.Replace("2", "0")
+                    strTMP_Label72 = strTMP_Label72.Replace("3", "")
 
                 Case 5 'VD
-                    strTMP_Label67 = strTMP_Label67.Replace("1", "9")
-                    strTMP_Label67 = strTMP_Label67.Replace("2", "0")
-                    strTMP_Label67 = strTMP_Label67.Replace("3", "")
+                    strTMP_Label72 = strTMP_Label72.Replace("1", "9")
+                    strTMP_Label72 = strTMP_Label72.Replace("2", "0")
+                    strTMP_Label72 = strTMP_Label72.Replace("3", "")
 
                 Case 6 'VE
-                    strTMP_Label67 = strTMP_Label67.Replace("1", "9")
-                    strTMP_Label67 = strTMP_Label67.Replace("2", "0")
-                    strTMP_Label67 = strTMP_Label67.Replace("3", "")
+                    strTMP_Label72 = strTMP_Label72.Replace("1", "9")
+                    strTMP_Label72 = strTMP_Label72.Replace("2", "0")
+                    strTMP_Label72 = strTMP_Label72.Replace("3", "")
 
                 Case Else
                     .lblFreeText(10) = ""
@@ -232,7 +232,7 @@ Public Class frmReport
 
             ' Runs for every device number. For unmatched numbers the text goes in with its digits
             ' unchanged.
-            .lblFreeText(10) = strTMP_Label67
+            .lblFreeText(10) = strTMP_Label72
 
             .Headline = frmStrings.Label57.Text
             .lblConfirmation = frmStrings.Label58.Text
@@ -278,7 +278,7 @@ Public Class frmReport
     Private Sub SetReportElements2()
 
         Dim strTMP As String
-        Dim dblTMP As Single
+        Dim sngTMP As Single
 
         Dim lngPipeCounter As Integer
 
@@ -346,14 +346,14 @@ Public Class frmReport
             For lngPipeCounter = 0 To frmMain.gsngDiameterPipe01.GetUpperBound(0)
                 strTMP = ""
 
-                dblTMP = frmMain.gsngDiameterPipe01(lngPipeCounter)
+                sngTMP = frmMain.gsngDiameterPipe01(lngPipeCounter)
 
-                If dblTMP > 0 Then
+                If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
                     blnCheck_PipeUsed(lngPipesUsed - 1) = True
 
                     ' One decimal using the current culture. For example, 4 gives "4.0".
-                    strTMP = Format(dblTMP, "0.0")
+                    strTMP = Format(sngTMP, "0.0")
 
                 End If
 
@@ -367,13 +367,13 @@ Public Class frmReport
 
                 strTMP = ""
 
-                dblTMP = frmMain.gsngDiameterPipe02(lngPipeCounter)
+                sngTMP = frmMain.gsngDiameterPipe02(lngPipeCounter)
 
-                If dblTMP > 0 Then
+                If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
                     blnCheck_PipeUsed(lngPipesUsed - 1) = True
 
-                    strTMP = Format(dblTMP, "0.0")
+                    strTMP = Format(sngTMP, "0.0")
 
                 End If
 
@@ -385,13 +385,13 @@ Public Class frmReport
             For lngPipeCounter = 0 To frmMain.gsngDiameterPipe03.GetUpperBound(0)
                 strTMP = ""
 
-                dblTMP = frmMain.gsngDiameterPipe03(lngPipeCounter)
+                sngTMP = frmMain.gsngDiameterPipe03(lngPipeCounter)
 
-                If dblTMP > 0 Then
+                If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
                     blnCheck_PipeUsed(lngPipesUsed - 1) = True
 
-                    strTMP = Format(dblTMP, "0.0")
+                    strTMP = Format(sngTMP, "0.0")
 
                 End If
 
@@ -404,13 +404,13 @@ Public Class frmReport
 
                 strTMP = ""
 
-                dblTMP = frmMain.gsngDiameterPipe04(lngPipeCounter)
+                sngTMP = frmMain.gsngDiameterPipe04(lngPipeCounter)
 
-                If dblTMP > 0 Then
+                If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
                     blnCheck_PipeUsed(lngPipesUsed - 1) = True
 
-                    strTMP = Format(dblTMP, "0.0")
+                    strTMP = Format(sngTMP, "0.0")
 
                 End If
 
@@ -423,13 +423,13 @@ Public Class frmReport
 
                 strTMP = ""
 
-                dblTMP = frmMain.gsngDiameterPipe05(lngPipeCounter)
+                sngTMP = frmMain.gsngDiameterPipe05(lngPipeCounter)
 
-                If dblTMP > 0 Then
+                If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
                     blnCheck_PipeUsed(lngPipesUsed - 1) = True
 
-                    strTMP = Format(dblTMP, "0.0")
+                    strTMP = Format(sngTMP, "0.0")
 
                 End If
 
@@ -442,13 +442,13 @@ Public Class frmReport
 
                 strTMP = ""
 
-                dblTMP = frmMain.gsngDiameterPipe06(lngPipeCounter)
+                sngTMP = frmMain.gsngDiameterPipe06(lngPipeCounter)
 
-                If dblTMP > 0 Then
+                If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
                     blnCheck_PipeUsed(lngPipesUsed - 1) = True
 
-                    strTMP = Format(dblTMP, "0.0")
+                    strTMP = Format(sngTMP, "0.0")
 
                 End If
 
@@ -461,13 +461,13 @@ Public Class frmReport
 
                 strTMP = ""
 
-                dblTMP = frmMain.gsngDiameterPipe07(lngPipeCounter)
+                sngTMP = frmMain.gsngDiameterPipe07(lngPipeCounter)
 
-                If dblTMP > 0 Then
+                If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
                     blnCheck_PipeUsed(lngPipesUsed - 1) = True
 
-                    strTMP = Format(dblTMP, "0.0")
+                    strTMP = Format(sngTMP, "0.0")
 
                 End If
 
@@ -480,13 +480,13 @@ Public Class frmReport
 
                 strTMP = ""
 
-                dblTMP = frmMain.gsngDiameterPipe08(lngPipeCounter)
+                sngTMP = frmMain.gsngDiameterPipe08(lngPipeCounter)
 
-                If dblTMP > 0 Then
+                If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
                     blnCheck_PipeUsed(lngPipesUsed - 1) = True
 
-                    strTMP = Format(dblTMP, "0.0")
+                    strTMP = Format(sngTMP, "0.0")
 
                 End If
 
