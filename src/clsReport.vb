@@ -91,9 +91,7 @@ Public Class clsReport
     ''' </summary>
     Public ReadOnly Property TODAY() As String
         Get
-            Dim h As String = Now().ToShortDateString & ", " & Now.ToShortTimeString
-
-            Return h
+            Return Now().ToShortDateString & ", " & Now.ToShortTimeString
         End Get
 
     End Property

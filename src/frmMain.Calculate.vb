@@ -24,7 +24,6 @@ Partial Public Class frmMain
         Dim PipeSystemIndex As Integer
         Dim i As Integer
         Dim strTemp As String
-        Dim strUtility(5) As String 'Structure of listing each piece of utility within same group
         Dim strListInfo As String 'Show info button in list
         Dim HolesRealDevice As Integer 'number of holes of device (real time)
         Dim HolesVirtualDevice As Integer 'number of holes of device (virtualized)
@@ -304,7 +303,6 @@ Partial Public Class frmMain
         Dim Possible As Boolean
         Dim UtilityClassIndex As Integer
         Dim strUtility(5) As String 'Structure of listing each piece of utility within same group
-        Dim strUtilityTemp As String 'Temporary to name of Utility class
 
         'Proceed
         For UtilityIndex = 0 To PipeUtiliy.GetUpperBound(0)
@@ -334,7 +332,6 @@ Partial Public Class frmMain
                     i = PipeUtiliy(UtilityIndex).Utility(UtilityClassIndex)
                     If i > 0 Then
                         Possible = True
-                        strUtilityTemp = GetName_Utility(PipeUtiliy(UtilityIndex).UtilityClass) 'Name of which utility class it belongs to
                         'Set name of utility
                         Select Case i
                             Case 1
@@ -890,9 +887,6 @@ Partial Public Class frmMain
         Dim intRow As Integer
         Dim tempValue As String
 
-        intColumn = e.ColumnIndex
-        intRow = e.RowIndex
-
         'Exit if not valid index
         If e.RowIndex < 0 Then Exit Sub
 
@@ -904,7 +898,7 @@ Partial Public Class frmMain
         If intRow = e.RowIndex Then
             tempValue = objPossibleSens.Rows(intRow).Cells(3).Value.ToString()
             If Not IsNothing(tempValue) Then
-                If CStr(tempValue) = mINFO And intColumn = 3 Then 'Desired cell on column 3
+                If tempValue = mINFO And intColumn = 3 Then 'Desired cell on column 3
                     mstrMessage = frmStrings.Label23.Text
                     MsgBox(mstrMessage, MsgBoxStyle.Information, gAppName)
                 End If
@@ -920,9 +914,6 @@ Partial Public Class frmMain
         Dim intRow As Integer
         Dim tempValue As String
 
-        intColumn = e.ColumnIndex
-        intRow = e.RowIndex
-
         'Exit if not valid index
         If e.RowIndex < 0 Then Exit Sub
 
@@ -934,7 +925,7 @@ Partial Public Class frmMain
         If intRow = e.RowIndex Then
             tempValue = objPossiblePipe.Rows(intRow).Cells(3).Value.ToString()
             If Not IsNothing(tempValue) Then
-                If CStr(tempValue) = mINFO And intColumn = 3 Then 'Desired cell on column 3
+                If tempValue = mINFO And intColumn = 3 Then 'Desired cell on column 3
                     'Determine if DEVICE.PART is of 6.5 or 12 volt version
                     tempValue = objPossiblePipe.Rows(intRow).Cells(1).Value.ToString 'Get fan volatage from column 1
                     If Not IsNothing(tempValue) Then

@@ -19,7 +19,6 @@ Partial Public Class frmMain
             Dim lngUpperBound As Long
             Dim bytMajor, bytMinor As Byte
             Dim strRevision As String
-            Dim intCounter As Integer
 
             ' init pointer position and get the number of sections
             intNumOfSections = aInfo(0)
@@ -49,12 +48,11 @@ Partial Public Class frmMain
             strRevision = Format(aInfo(lngUpperBound - 8), "00") & Format(aInfo(lngUpperBound - 7), "00") & "." & Format(aInfo(lngUpperBound - 6), "00") & "." & Format(aInfo(lngUpperBound - 5), "00")
 
             ' validate the gloabl file rev
-            intCounter = mintMinor - 1
             ' The file stores the application's minor number minus one, so with mintMinor = 5 the
             ' byte at U-3 must be 4. The bytes at U-4 and U-2 must equal mintMajor and mintBuild
             ' exactly.
             If (aInfo(lngUpperBound - 4) <> mintMajor) Or _
-                (aInfo(lngUpperBound - 3) <> intCounter) Or _
+                (aInfo(lngUpperBound - 3) <> mintMinor - 1) Or _
                 (aInfo(lngUpperBound - 2) <> mintBuild) Then
                 mstrMessage = frmStrings.Label36.Text & vbNewLine & vbNewLine & frmStrings.Label38.Text
                 MsgBox(mstrMessage, MsgBoxStyle.Critical, gAppName)
@@ -304,10 +302,7 @@ Partial Public Class frmMain
         ' call a sub to set up the UI for this device
         If mblnStartUp Then Exit Sub
 
-        Dim strTag As String
-        strTag = Me.cboDeviceType.SelectedItem.ToString
-
-        ShowDevice(strTag)
+        ShowDevice(Me.cboDeviceType.SelectedItem.ToString)
 
     End Sub
 

@@ -405,7 +405,7 @@ Partial Public Class frmMain
         Dim bBohrung As Boolean
         Dim strForm As String
         Dim i, intPipeForm As Integer
-        Dim intvMin, intvMax, intvDiff, intvDurch As Integer
+        Dim intvMin, intvMax, intvDurch As Integer
 
         ' Read type of pipe
         strForm = cboAsymPipeSystem.SelectedItem.ToString
@@ -499,7 +499,6 @@ Partial Public Class frmMain
                 If h8 > intvMax Then intvMax = h8
             End If
         End With
-        intvDiff = intvMax - intvMin
         intvDurch = intvMin * 2
         ' For example, 3, 5 and 6 holes give 3 * 2 = 6 >= 6, which is accepted. 3 and 7 holes give
         ' 6 < 7, which is rejected.
@@ -567,7 +566,7 @@ Partial Public Class frmMain
 
         ' Build result string for report
         gstrResult_DeviceName = cboDeviceType.SelectedItem.ToString
-        gstrResult_NumOfHoles = CInt(lblSumOfHoles.Text)
+        gstrResult_NumOfHoles = lblSumOfHoles.Text
         gstrResult_Sens = objPossibleSens.SelectedCells.Item(0).Value()
         gstrResult_FilterName = cboFilter.SelectedItem.ToString
         If blnAux Then

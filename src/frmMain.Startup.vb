@@ -80,10 +80,7 @@ Partial Public Class frmMain
 
     Private Function LoadProgramLanguage(ByVal intCultureNumber As Object) As Boolean
 
-        Dim booCommaDecimal As Boolean = True
-
         Thread.CurrentThread.CurrentUICulture = New CultureInfo("en-GB", False)
-        booCommaDecimal = True
 
     End Function
 
@@ -208,8 +205,7 @@ Partial Public Class frmMain
 
         ' SelectedItem is not Nothing here because CompChoice always adds at least one device and
         ' selects index 0.
-        Dim strType As String = cboDeviceType.SelectedItem.ToString
-        ShowDevice(strType)
+        ShowDevice(cboDeviceType.SelectedItem.ToString)
 
     End Sub
 

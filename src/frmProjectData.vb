@@ -17,23 +17,21 @@ Public Class frmProjectData
 
         ' Initialize the zero line combobox
         Dim N As Integer
-        Dim F As ComboBox = Me.cboNumOfZeroLines
-        F.Items.Clear()
+        cboNumOfZeroLines.Items.Clear()
         For N = 0 To NUMOFZEROLINES
-            F.Items.Add(CStr(N))
+            cboNumOfZeroLines.Items.Add(CStr(N))
         Next
 
         If IsNumeric(My.Settings.ZeroLineNumber) Then
             N = My.Settings.ZeroLineNumber
             If N <= NUMOFZEROLINES Then
-                F.SelectedIndex = N
+                cboNumOfZeroLines.SelectedIndex = N
             Else
-                F.SelectedIndex = 0
+                cboNumOfZeroLines.SelectedIndex = 0
             End If
         Else
-            F.SelectedIndex = 0
+            cboNumOfZeroLines.SelectedIndex = 0
         End If
-        F = Nothing
 
         ToolStripButton1.ToolTipText = frmStrings.Label51.Text
         ToolStripButton2.ToolTipText = frmStrings.Label52.Text
@@ -46,23 +44,20 @@ Public Class frmProjectData
 
 
         ' Collect the input information from controlls.
-        Dim m_frmMain As frmMain = frmMain
-        ReDim m_frmMain.gstrResult_ProjectData(NUMOFTEXTFIELDS - 1)
-        m_frmMain.gstrResult_ProjectData(0) = Me.txtSupervisor.Text
-        m_frmMain.gstrResult_ProjectData(1) = Me.txtCompany.Text
-        m_frmMain.gstrResult_ProjectData(2) = Me.txtLocation.Text
-        m_frmMain.gstrResult_ProjectData(3) = Me.txtProjectName.Text
-        m_frmMain.gstrResult_ProjectData(4) = Me.txtAddress1.Text
-        m_frmMain.gstrResult_ProjectData(5) = Me.txtAddress2.Text
-        m_frmMain.gstrResult_ProjectData(6) = Me.txtAddress3.Text
+        ReDim frmMain.gstrResult_ProjectData(NUMOFTEXTFIELDS - 1)
+        frmMain.gstrResult_ProjectData(0) = Me.txtSupervisor.Text
+        frmMain.gstrResult_ProjectData(1) = Me.txtCompany.Text
+        frmMain.gstrResult_ProjectData(2) = Me.txtLocation.Text
+        frmMain.gstrResult_ProjectData(3) = Me.txtProjectName.Text
+        frmMain.gstrResult_ProjectData(4) = Me.txtAddress1.Text
+        frmMain.gstrResult_ProjectData(5) = Me.txtAddress2.Text
+        frmMain.gstrResult_ProjectData(6) = Me.txtAddress3.Text
 
-        m_frmMain.gintResult_NumOfZeroLines = CType(cboNumOfZeroLines.SelectedItem, Integer)
+        frmMain.gintResult_NumOfZeroLines = CType(cboNumOfZeroLines.SelectedItem, Integer)
 
         ' save the selected number of zero lines for TF calculation.
-        My.Settings.ZeroLineNumber = m_frmMain.gintResult_NumOfZeroLines
+        My.Settings.ZeroLineNumber = frmMain.gintResult_NumOfZeroLines
         My.Settings.Save()
-
-        m_frmMain = Nothing
 
         If bAskSaving Then
             Dim Msg As String

@@ -146,7 +146,7 @@ ErrHand:
         Dim intTemp As Byte, intShort As Byte, intk As Int64, intCRC As Int64
         ' A Byte XOR a Byte is always 0 to 255, so the lookup stays inside the 256-entry table.
         intTemp = bytData Xor bytCRCHighByte
-        intk = mvntCRCTable(CInt(intTemp))
+        intk = mvntCRCTable(intTemp)
         intCRC = intk And &HFF00
         ' intCRC holds only the table entry's high byte, so the division is exact and gives 0 to
         ' 255; for example &H1021 masks to &H1000 and becomes &H10, which CByte accepts.
