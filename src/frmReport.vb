@@ -283,7 +283,7 @@ Public Class frmReport
         Dim lngPipeCounter As Integer
 
         Dim lngHoles As Integer = 0
-        Dim lngPipesUsed As Integer = 0
+        Dim lngPipeNumber As Integer = 0
 
         Dim strHeadlines_PipeCountName(7) As String
         Dim blnCheck_PipeUsed(7) As Boolean
@@ -337,10 +337,10 @@ Public Class frmReport
             'Im Report immer 8 Rohre darstellen. Die Berechnungsrohre werden von rechts nach links eingesetzt.
 
             '=========================================================================================
-            lngPipesUsed = 1
+            lngPipeNumber = 1
 
-            ' lngPipesUsed is the pipe number, 1 to 8, and marks column lngPipesUsed - 1. A
-            ' diameter above 0 marks the pipe used and raises lngHoles to its 1-based position.
+            ' lngPipeNumber, 1 to 8, marks column lngPipeNumber - 1. A diameter above 0 marks the
+            ' pipe used and raises lngHoles to its 1-based position.
             ' Example: the highest filled index across all pipes being 4 gives lngHoles = 5. Zero
             ' or negative leaves the cell empty.
             For lngPipeCounter = 0 To frmMain.gsngDiameterPipe01.GetUpperBound(0)
@@ -350,7 +350,7 @@ Public Class frmReport
 
                 If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
-                    blnCheck_PipeUsed(lngPipesUsed - 1) = True
+                    blnCheck_PipeUsed(lngPipeNumber - 1) = True
 
                     ' One decimal using the current culture. For example, 4 gives "4.0".
                     strTMP = Format(sngTMP, "0.0")
@@ -362,7 +362,7 @@ Public Class frmReport
             Next
             '=========================================================================================
 
-            lngPipesUsed = 2
+            lngPipeNumber = 2
             For lngPipeCounter = 0 To frmMain.gsngDiameterPipe02.GetUpperBound(0)
 
                 strTMP = ""
@@ -371,7 +371,7 @@ Public Class frmReport
 
                 If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
-                    blnCheck_PipeUsed(lngPipesUsed - 1) = True
+                    blnCheck_PipeUsed(lngPipeNumber - 1) = True
 
                     strTMP = Format(sngTMP, "0.0")
 
@@ -381,7 +381,7 @@ Public Class frmReport
 
             Next
 
-            lngPipesUsed = 3
+            lngPipeNumber = 3
             For lngPipeCounter = 0 To frmMain.gsngDiameterPipe03.GetUpperBound(0)
                 strTMP = ""
 
@@ -389,7 +389,7 @@ Public Class frmReport
 
                 If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
-                    blnCheck_PipeUsed(lngPipesUsed - 1) = True
+                    blnCheck_PipeUsed(lngPipeNumber - 1) = True
 
                     strTMP = Format(sngTMP, "0.0")
 
@@ -399,7 +399,7 @@ Public Class frmReport
 
             Next
 
-            lngPipesUsed = 4
+            lngPipeNumber = 4
             For lngPipeCounter = 0 To frmMain.gsngDiameterPipe04.GetUpperBound(0)
 
                 strTMP = ""
@@ -408,7 +408,7 @@ Public Class frmReport
 
                 If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
-                    blnCheck_PipeUsed(lngPipesUsed - 1) = True
+                    blnCheck_PipeUsed(lngPipeNumber - 1) = True
 
                     strTMP = Format(sngTMP, "0.0")
 
@@ -418,7 +418,7 @@ Public Class frmReport
 
             Next
 
-            lngPipesUsed = 5
+            lngPipeNumber = 5
             For lngPipeCounter = 0 To frmMain.gsngDiameterPipe05.GetUpperBound(0)
 
                 strTMP = ""
@@ -427,7 +427,7 @@ Public Class frmReport
 
                 If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
-                    blnCheck_PipeUsed(lngPipesUsed - 1) = True
+                    blnCheck_PipeUsed(lngPipeNumber - 1) = True
 
                     strTMP = Format(sngTMP, "0.0")
 
@@ -437,7 +437,7 @@ Public Class frmReport
 
             Next
 
-            lngPipesUsed = 6
+            lngPipeNumber = 6
             For lngPipeCounter = 0 To frmMain.gsngDiameterPipe06.GetUpperBound(0)
 
                 strTMP = ""
@@ -446,7 +446,7 @@ Public Class frmReport
 
                 If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
-                    blnCheck_PipeUsed(lngPipesUsed - 1) = True
+                    blnCheck_PipeUsed(lngPipeNumber - 1) = True
 
                     strTMP = Format(sngTMP, "0.0")
 
@@ -456,7 +456,7 @@ Public Class frmReport
 
             Next
 
-            lngPipesUsed = 7
+            lngPipeNumber = 7
             For lngPipeCounter = 0 To frmMain.gsngDiameterPipe07.GetUpperBound(0)
 
                 strTMP = ""
@@ -465,7 +465,7 @@ Public Class frmReport
 
                 If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
-                    blnCheck_PipeUsed(lngPipesUsed - 1) = True
+                    blnCheck_PipeUsed(lngPipeNumber - 1) = True
 
                     strTMP = Format(sngTMP, "0.0")
 
@@ -475,7 +475,7 @@ Public Class frmReport
 
             Next
 
-            lngPipesUsed = 8
+            lngPipeNumber = 8
             For lngPipeCounter = 0 To frmMain.gsngDiameterPipe08.GetUpperBound(0)
 
                 strTMP = ""
@@ -484,7 +484,7 @@ Public Class frmReport
 
                 If sngTMP > 0 Then
                     If lngPipeCounter + 1 > lngHoles Then lngHoles = lngPipeCounter + 1
-                    blnCheck_PipeUsed(lngPipesUsed - 1) = True
+                    blnCheck_PipeUsed(lngPipeNumber - 1) = True
 
                     strTMP = Format(sngTMP, "0.0")
 
